@@ -71,7 +71,7 @@ Public Class FormUtama
     End Sub
 
     Private Sub BtnIngat2_Click(sender As System.Object, e As System.EventArgs) Handles BtnIngat2.Click
-        FormReminder.Show()
+        FormTagihan.Show()
     End Sub
 
     Private Sub BtnPekerjaan_Click(sender As System.Object, e As System.EventArgs) Handles BtnPekerjaan.Click

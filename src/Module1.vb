@@ -10,9 +10,13 @@ Module Module1
     End Function
 
     ' Eksekusi SELECT
-    Public Function SQLTable(ByVal Source As String) As DataTable
+    Public Function SQLTable(ByVal Source As String, ByVal ParamArray Values() As Object) As DataTable
         Try
             Dim Da As New OleDbDataAdapter(Source, ConString)
+            ' Each ? takes the next value, in order.
+            For Each v As Object In Values
+                Da.SelectCommand.Parameters.AddWithValue("?", v)
+            Next
             Dim Dt As New DataTable
             Da.Fill(Dt)
             Return Dt

@@ -1,0 +1,46 @@
+-- The program's database (adv.accdb, an SQLite file under the OleDb stand-in).
+-- The forms address ORDER1's columns by position: keep this order.
+-- Amounts are numbers; dates are the text the forms write ('yyyy/MM/dd', 'yyyy/MM').
+CREATE TABLE ORDER1 (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    KODE TEXT,
+    TGL_TERIMA TEXT,
+    PEKERJAAN TEXT,
+    KLIEN TEXT,
+    BIRO TEXT,
+    BELI NUMERIC,
+    HARGA NUMERIC,
+    PPN_PT NUMERIC,
+    PPH_PT NUMERIC,
+    PPN_CV NUMERIC,
+    PPH_CV NUMERIC,
+    TOTAL NUMERIC,
+    PERIODE_1 TEXT,
+    PERIODE_2 TEXT,
+    TAGIHAN_1 NUMERIC,
+    TGL_BAYAR_1 TEXT,
+    TAGIHAN_2 NUMERIC,
+    TGL_BAYAR_2 TEXT,
+    TAGIHAN_3 NUMERIC,
+    TGL_BAYAR_3 TEXT,
+    TAGIHAN_4 NUMERIC,
+    TGL_BAYAR_4 TEXT,
+    AR NUMERIC,
+    KET TEXT,
+    TGL_BAYAR_INPUT TEXT,
+    POTONGAN NUMERIC,
+    GRUP TEXT
+);
+
+CREATE TABLE TAGIHAN (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    KODE TEXT,
+    TAGIHAN TEXT,
+    JUMLAH NUMERIC,
+    TGL TEXT,
+    APPROVE TEXT
+);
+
+CREATE VIEW VW_TAGIHAN AS
+    SELECT T.*, O.PEKERJAAN, O.KLIEN, O.BIRO
+    FROM TAGIHAN T LEFT JOIN ORDER1 O ON O.KODE = T.KODE;

@@ -102,16 +102,16 @@ Public Class Form1
         FormUpdate.TxtBiro.Text = DGV.SelectedRows(0).Cells(5).Value
         FormUpdate.TxtBeli.Text = DGV.SelectedRows(0).Cells(6).Value
         FormUpdate.TxtHarga.Text = DGV.SelectedRows(0).Cells(7).Value
-        ' Cells 8-9 and 10-11 are two tax pairs. A nonzero cell 8 picks RBPT and a nonzero cell 10
-        ' picks RBCV. If both are nonzero, the second pair wins. If both are zero, no radio button
+        ' Cells 8-9 and 10-11 are two tax pairs. A nonzero cell 8 picks RBPT2 and a nonzero cell 10
+        ' picks RBCV2. If both are nonzero, the second pair wins. If both are zero, no radio button
         ' is set and the tax boxes keep their earlier text.
         If DGV.SelectedRows(0).Cells(8).Value <> 0 Then
-            FormUpdate.RBPT.Checked = True
+            FormUpdate.RBPT2.Checked = True
             FormUpdate.TxtPPN.Text = DGV.SelectedRows(0).Cells(8).Value
             FormUpdate.TxtPPH.Text = DGV.SelectedRows(0).Cells(9).Value
         End If
         If DGV.SelectedRows(0).Cells(10).Value <> 0 Then
-            FormUpdate.RBCV.Checked = True
+            FormUpdate.RBCV2.Checked = True
             FormUpdate.TxtPPN.Text = DGV.SelectedRows(0).Cells(10).Value
             FormUpdate.TxtPPH.Text = DGV.SelectedRows(0).Cells(11).Value
         End If

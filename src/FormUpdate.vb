@@ -22,9 +22,9 @@ Public Class FormUpdate
     Private Sub BtnSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSimpan.Click
         ' Numbers are stored without their dots. Only the column pair of the checked type (RBPT2
         ' or RBCV2) gets the PPN/PPh values and the other pair gets "0"; with neither checked, all
-        ' four are "0". TGL_TERIMA keeps only the year and month of DTP1. The row is matched by
+        ' four are "0". TGL_TERIMA keeps only the year and month of DTP. The row is matched by
         ' the code shown in LblKode.
-        ExecSQL("update ORDER1 set TGL_TERIMA = '" & Format(DTP1.Value, "yyyy/MM") & _
+        ExecSQL("update ORDER1 set TGL_TERIMA = '" & Format(DTP.Value, "yyyy/MM") & _
             "',PEKERJAAN = '" & Aman(TxtPek.Text) & "',KLIEN = '" & Aman(TxtKlien.Text) & "',BIRO = '" & Aman(TxtBiro.Text) & _
             "',BELI = '" & Aman(Replace(TxtBeli.Text, ".", "")) & "',HARGA = '" & Aman(Replace(TxtHarga.Text, ".", "")) & "',PPN_PT = '" & IIf(RBPT2.Checked, Aman(Replace(TxtPPN.Text, ".", "")), "0") & "',PPH_PT = '" & IIf(RBPT2.Checked, Aman(Replace(TxtPPH.Text, ".", "")), "0") & "',PPN_CV = '" & IIf(RBCV2.Checked, Aman(Replace(TxtPPN.Text, ".", "")), "0") & "',PPH_CV = '" & IIf(RBCV2.Checked, Aman(Replace(TxtPPH.Text, ".", "")), "0") & "',TOTAL = '" & Aman(Replace(LblTotal.Text, ".", "")) & _
             "',PERIODE_1 = '" & Format(DTP1.Value, "yyyy/MM/dd") & "',PERIODE_2 = '" & Format(DTP2.Value, "yyyy/MM/dd") & _

@@ -54,7 +54,7 @@ Friend Module Ui
         Next
     End Sub
 
-    ' A fresh database from the schema, named to the program as FormUtama's setting does.
+    ' A fresh database from the schema, named in the setting file that FormUtama reads.
     Public Function FreshDatabase() As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "adv-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
@@ -64,9 +64,26 @@ Friend Module Ui
             cmd.CommandText = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
             cmd.ExecuteNonQuery()
         End Using
-        App.FormUtama.LblServer.Text = dir
+        ' FormUtama leaves the setting file open; the reader's finalizer lets it be written again.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        IO.File.WriteAllText("C:\CONTOH_USAHA.TXT", dir)
+        App.FormUtama.Show()
         Return dir
     End Function
+
+    ' Double-clicks the row of FormCari's list whose KODE (and TAGIHAN, if given) match.
+    Public Sub Pick(ByVal kode As String, Optional ByVal tagihan As String = Nothing)
+        Dim grid = App.FormCari.DGV
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("KODE").Value) = kode AndAlso (tagihan Is Nothing OrElse CStr(r.Cells("TAGIHAN").Value) = tagihan))
+        grid.CurrentCell = row.Cells("KODE")
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(row.Cells("KODE").ColumnIndex, row.Index)})
+    End Sub
+
+    ' An order as FormTambah saves it: nothing billed yet, AR = TOTAL.
+    Public Sub AddOrder(ByVal kode As String, ByVal total As Long)
+        ExecSQL("insert into ORDER1 (KODE,TGL_TERIMA,PEKERJAAN,KLIEN,BIRO,TOTAL,TAGIHAN_1,TAGIHAN_2,TAGIHAN_3,TAGIHAN_4,AR,KET) values ('" & kode & "','2026/12','Baliho " & kode & "','ACME','BIRO A'," & total & ",0,0,0,0," & total & ",'')")
+    End Sub
 
     Private Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

@@ -4,4 +4,4 @@ set -e
 cd "$(dirname "$0")"
 dotnet build tests/Advertising.Tests/Advertising.Tests.vbproj -nologo -v q
 cd tests/Advertising.Tests/bin/Debug
-LANG=id_ID.UTF-8 xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Advertising.Tests.dll -parallel none "$@"
+LANG=id_ID.UTF-8 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Advertising.Tests.dll -parallel none "$@"

@@ -1,9 +1,5 @@
 ' Jobs 7 to 9: billing schedule (FormPembayaran2), approval (FormApprove), reminder (FormTagihan).
 Public Class BillingTests
-    Private Shared Function Order(ByVal kode As String) As DataRow
-        Return SQLTable("select * from ORDER1 where KODE = ?", kode).Rows(0)
-    End Function
-
     ' Schedules an instalment as a user does: Cari, pick the order, instalment, amount, Simpan.
     Private Shared Sub Schedule(ByVal kode As String, ByVal tagihan As Integer, ByVal jumlah As String)
         Dim f = App.FormPembayaran2
@@ -37,7 +33,7 @@ Public Class BillingTests
                    Assert.True(App.FormLaporanInvoice.Visible)
 
                    Approve("P-0001", New Date(2027, 1, 10))
-                   Dim r = Order("P-0001")
+                   Dim r = Ui.Order("P-0001")
                    Assert.Equal(400000L, r("TAGIHAN_1"))
                    Assert.Equal("2027/01/10", r("TGL_BAYAR_1"))
                    Assert.Equal(600000L, r("AR"))
@@ -46,7 +42,7 @@ Public Class BillingTests
 
                    Schedule("P-0001", 2, "600000")
                    Approve("P-0001", New Date(2027, 2, 10))
-                   r = Order("P-0001")
+                   r = Ui.Order("P-0001")
                    Assert.Equal(600000L, r("TAGIHAN_2"))
                    Assert.Equal(0L, r("AR"))
                    Assert.Equal("LUNAS", r("KET"))
@@ -91,7 +87,7 @@ Public Class BillingTests
                    Assert.Equal("1.000.000", f.LblSisa.Text)
                    f.DTP.Value = New Date(2027, 1, 15)
                    f.BtnSimpan.PerformClick()
-                   Dim r = Order("P-0001")
+                   Dim r = Ui.Order("P-0001")
                    Assert.Equal("2027/01/15", r("TGL_BAYAR_1"))
                    Assert.Equal("1", r("TGL_BAYAR_INPUT"))
                    Assert.Equal(1000000L, r("AR"))

@@ -85,6 +85,10 @@ Friend Module Ui
         ExecSQL("insert into ORDER1 (KODE,TGL_TERIMA,PEKERJAAN,KLIEN,BIRO,TOTAL,TAGIHAN_1,TAGIHAN_2,TAGIHAN_3,TAGIHAN_4,AR,KET) values ('" & kode & "','2026/12','Baliho " & kode & "','ACME','BIRO A'," & total & ",0,0,0,0," & total & ",'')")
     End Sub
 
+    Public Function Order(ByVal kode As String) As DataRow
+        Return SQLTable("select * from ORDER1 where KODE = ?", kode).Rows(0)
+    End Function
+
     Private Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()

@@ -18,10 +18,6 @@ Public Class OrderTests
         f.BtnSimpan.PerformClick()
     End Sub
 
-    Private Shared Function Order(ByVal kode As String) As DataRow
-        Return SQLTable("select * from ORDER1 where KODE = ?", kode).Rows(0)
-    End Function
-
     <Fact>
     Public Sub AddSavesTaxDiscountTotalAndReceivedDate()
         Ui.Run(Sub()
@@ -29,7 +25,7 @@ Public Class OrderTests
                    App.FormTambah.Show()
                    Assert.Equal("P-0001", App.FormTambah.LblKode.Text)
                    AddOrder("Baliho", "ACME", "BIRO A", "1000000", True, "50000", New Date(2026, 3, 9))
-                   Dim r = Order("P-0001")
+                   Dim r = Ui.Order("P-0001")
                    Assert.Equal(100000L, r("PPN_PT"))
                    Assert.Equal(20000L, r("PPH_PT"))
                    Assert.Equal(0L, r("PPN_CV"))
@@ -89,7 +85,7 @@ Public Class OrderTests
                    Assert.True(u.RBPT2.Checked)
                    u.TxtKlien.Text = "BETA"
                    u.BtnSimpan.PerformClick()
-                   Dim r = Order("P-0001")
+                   Dim r = Ui.Order("P-0001")
                    Assert.Equal("BETA", r("KLIEN"))
                    Assert.Equal(100000L, r("PPN_PT"))
                    Assert.Equal(20000L, r("PPH_PT"))

@@ -172,6 +172,7 @@ Public Class FormPembayaran2
         LblKlien.Text = ""
         LblApprove.Text = ""
         CmbTagihan.SelectedText = ""
+        CmbTagihan.SelectedIndex = -1 ' clear the choice too, so the same number can be chosen again
         DTP.Value = Now
         ' After a reset the grid shows every billing record, not just one work order.
         LoadGrid4()

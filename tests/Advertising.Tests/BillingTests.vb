@@ -50,6 +50,18 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub SecondOrderInTheSameWindowKeepsItsInstalment()
+        Ui.Run(Sub()
+                   Ui.FreshDatabase()
+                   Ui.AddOrder("P-0001", 1000000)
+                   Ui.AddOrder("P-0002", 1000000)
+                   Schedule("P-0001", 1, "300000")
+                   Schedule("P-0002", 1, "200000")
+                   Assert.Equal("1", SQLTable("select TAGIHAN from TAGIHAN where KODE = 'P-0002'").Rows(0)(0))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AmountAboveWhatIsOwedAndRepeatedInstalmentAreRefused()
         Ui.Run(Sub()
                    Ui.FreshDatabase()

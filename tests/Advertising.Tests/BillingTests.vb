@@ -1,16 +1,5 @@
 ' Jobs 7 to 9: billing schedule (FormPembayaran2), approval (FormApprove), reminder (FormTagihan).
 Public Class BillingTests
-    ' Schedules an instalment as a user does: Cari, pick the order, instalment, amount, Simpan.
-    Private Shared Sub Schedule(ByVal kode As String, ByVal tagihan As Integer, ByVal jumlah As String)
-        Dim f = App.FormPembayaran2
-        f.Show()
-        f.BtnCari2.PerformClick()
-        Ui.Pick(kode)
-        f.CmbTagihan.SelectedIndex = tagihan - 1
-        f.TxtJml.Text = jumlah
-        f.BtnSimpan2.PerformClick()
-    End Sub
-
     Private Shared Sub Approve(ByVal kode As String, ByVal paid As Date)
         Dim f = App.FormApprove
         f.Show()
@@ -25,7 +14,7 @@ Public Class BillingTests
         Ui.Run(Sub()
                    Ui.FreshDatabase()
                    Ui.AddOrder("P-0001", 1000000)
-                   Schedule("P-0001", 1, "400000")
+                   Ui.Schedule("P-0001", 1, "400000")
                    Dim entry = SQLTable("select * from TAGIHAN").Rows.Cast(Of DataRow).Single()
                    Assert.Equal(400000L, entry("JUMLAH"))
                    Assert.Equal("", entry("APPROVE"))
@@ -40,7 +29,7 @@ Public Class BillingTests
                    Assert.Equal("", r("KET"))
                    Assert.Equal("Approved", SQLTable("select APPROVE from TAGIHAN").Rows(0)(0))
 
-                   Schedule("P-0001", 2, "600000")
+                   Ui.Schedule("P-0001", 2, "600000")
                    Approve("P-0001", New Date(2027, 2, 10))
                    r = Ui.Order("P-0001")
                    Assert.Equal(600000L, r("TAGIHAN_2"))
@@ -55,8 +44,8 @@ Public Class BillingTests
                    Ui.FreshDatabase()
                    Ui.AddOrder("P-0001", 1000000)
                    Ui.AddOrder("P-0002", 1000000)
-                   Schedule("P-0001", 1, "300000")
-                   Schedule("P-0002", 1, "200000")
+                   Ui.Schedule("P-0001", 1, "300000")
+                   Ui.Schedule("P-0002", 1, "200000")
                    Assert.Equal("1", SQLTable("select TAGIHAN from TAGIHAN where KODE = 'P-0002'").Rows(0)(0))
                End Sub)
     End Sub
@@ -66,7 +55,7 @@ Public Class BillingTests
         Ui.Run(Sub()
                    Ui.FreshDatabase()
                    Ui.AddOrder("P-0001", 1000000)
-                   Schedule("P-0001", 1, "400000")
+                   Ui.Schedule("P-0001", 1, "400000")
                    App.FormPembayaran2.BtnKeluar2.PerformClick()
                    Ui.Messages.Clear()
                    Dim f = App.FormPembayaran2

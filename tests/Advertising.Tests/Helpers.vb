@@ -80,6 +80,17 @@ Friend Module Ui
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(row.Cells("KODE").ColumnIndex, row.Index)})
     End Sub
 
+    ' Schedules an instalment as a user does: Cari, pick the order, instalment, amount, Simpan.
+    Public Sub Schedule(ByVal kode As String, ByVal tagihan As Integer, ByVal jumlah As String)
+        Dim f = App.FormPembayaran2
+        f.Show()
+        f.BtnCari2.PerformClick()
+        Pick(kode)
+        f.CmbTagihan.SelectedIndex = tagihan - 1
+        f.TxtJml.Text = jumlah
+        f.BtnSimpan2.PerformClick()
+    End Sub
+
     ' An order as FormTambah saves it: nothing billed yet, AR = TOTAL.
     Public Sub AddOrder(ByVal kode As String, ByVal total As Long)
         ExecSQL("insert into ORDER1 (KODE,TGL_TERIMA,PEKERJAAN,KLIEN,BIRO,TOTAL,TAGIHAN_1,TAGIHAN_2,TAGIHAN_3,TAGIHAN_4,AR,KET) values ('" & kode & "','2026/12','Baliho " & kode & "','ACME','BIRO A'," & total & ",0,0,0,0," & total & ",'')")

@@ -34,13 +34,7 @@ Public Class ReportTests
                    Ui.FreshDatabase()
                    Ui.AddOrder("P-0001", 1000000)
                    ExecSQL("insert into TAGIHAN (KODE,TAGIHAN,JUMLAH,TGL,APPROVE) values ('P-0001','1',400000,'2026/12/01','Approved')")
-                   Dim p = App.FormPembayaran2
-                   p.Show()
-                   p.BtnCari2.PerformClick()
-                   Ui.Pick("P-0001")
-                   p.CmbTagihan.SelectedIndex = 1
-                   p.TxtJml.Text = "250000"
-                   p.BtnSimpan2.PerformClick()
+                   Ui.Schedule("P-0001", 2, "250000")
                    Dim inv = Shown(App.FormLaporanInvoice.CrystalReportViewer1).Rows.Cast(Of DataRow).Single()
                    Assert.Equal("2", inv("TAGIHAN"))
                    Assert.Equal(250000L, inv("JUMLAH"))

@@ -8,7 +8,7 @@ Public Class FormTambah
         UangText(TxtHarga)
         ' Dots are removed before Val because Val stops at the second dot. Without this,
         ' "1.500.000" would read as 1.5 instead of 1500000.
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
     End Sub
 
     Private Sub BtnSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSimpan.Click
@@ -150,13 +150,13 @@ Public Class FormTambah
     End Sub
 
     Private Sub RBPT_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBPT.CheckedChanged
-        ' This total leaves out the discount, unlike the total computed from TxtPPN and TxtPPH.
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        ' The total takes the PPN, PPh and discount boxes, the values the save writes.
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
         TxtPot.Focus()
     End Sub
 
     Private Sub RBCV_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBCV.CheckedChanged
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
         TxtPot.Focus()
     End Sub
 
@@ -221,7 +221,7 @@ Public Class FormTambah
         LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
     End Sub
 
-    Private Sub DTP_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTP.CloseUp
+    Private Sub DTP_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTP.CloseUp, DTP.ValueChanged
         Label17.Text = DTP.Value.Year & DTP.Value.Month
     End Sub
 

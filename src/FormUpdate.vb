@@ -7,10 +7,11 @@ Public Class FormUpdate
     Private Sub TxtHarga_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtHarga.TextChanged
         UangText(TxtHarga)
         ' Dots are stripped as thousands separators before Val. PPN is 10% and PPh 2% of the
-        ' price, e.g. "1.000.000" gives 100000 and 20000, so the total is 1080000.
+        ' price, e.g. "1.000.000" gives 100000 and 20000; the total takes the PPN, PPh and
+        ' discount boxes, the values the save writes.
         LblPPN.Text = Val(Replace(TxtHarga.Text, ".", "")) * 10 / 100
         LblPPH.Text = Val(Replace(TxtHarga.Text, ".", "")) * 2 / 100
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
     End Sub
 
     Private Function Aman(ByVal s As String) As String
@@ -20,6 +21,9 @@ Public Class FormUpdate
     End Function
 
     Private Sub BtnSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSimpan.Click
+        If LblKode.Text = "" Then
+            Exit Sub
+        End If
         ' Numbers are stored without their dots. Only the column pair of the checked type (RBPT2
         ' or RBCV2) gets the PPN/PPh values and the other pair gets "0"; with neither checked, all
         ' four are "0". TGL_TERIMA keeps only the year and month of DTP. The row is matched by
@@ -30,8 +34,8 @@ Public Class FormUpdate
             "',PERIODE_1 = '" & Format(DTP1.Value, "yyyy/MM/dd") & "',PERIODE_2 = '" & Format(DTP2.Value, "yyyy/MM/dd") & _
              "',POTONGAN = '" & Aman(Replace(TxtPot.Text, ".", "")) & "' where KODE = '" & Aman(LblKode.Text) & "'")
         MsgBox("Berhasil diupdate")
-        ' The fields are cleared before the main list reloads, so a second click without reloading
-        ' a row sends the cleared values.
+        ' The fields and the code are cleared before the main list reloads, so a second click
+        ' without reloading a row saves nothing.
         kosong()
         Form1.LoadGrid()
     End Sub
@@ -98,6 +102,7 @@ Public Class FormUpdate
     ''' always see a number.
     ''' </summary>
     Sub kosong()
+        LblKode.Text = ""
         TxtPek.Text = ""
         TxtKlien.Text = ""
         TxtBiro.Text = ""
@@ -158,13 +163,13 @@ Public Class FormUpdate
     End Sub
 
     Private Sub RBPT_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBPT.CheckedChanged
-        ' This total leaves out the discount, unlike the one built from TxtPPN/TxtPPH.
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        ' The total takes the PPN, PPh and discount boxes, the values the save writes.
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
         TxtPot.Focus()
     End Sub
 
     Private Sub RBCV_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBCV.CheckedChanged
-        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(LblPPN.Text, ".", "")) - Val(Replace(LblPPH.Text, ".", ""))
+        LblTotal.Text = Val(Replace(TxtHarga.Text, ".", "")) + Val(Replace(TxtPPN.Text, ".", "")) - Val(Replace(TxtPPH.Text, ".", "")) - Val(Replace(TxtPot.Text, ".", ""))
         TxtPot.Focus()
     End Sub
 

@@ -33,7 +33,17 @@ Public Class OrderTests
                    Assert.Equal(1030000L, r("AR"))
                    Assert.Equal(50000L, r("POTONGAN"))
                    Assert.Equal("2026/03", r("TGL_TERIMA"))
+                   Assert.Equal("20263", r("GRUP"))
                    Assert.Equal("P-0002", App.FormTambah.LblKode.Text)
+
+                   ' The price edited after the tax and discount: the total keeps them.
+                   Dim f = App.FormTambah
+                   f.TxtHarga.Text = "1000000"
+                   f.RBPT2.Checked = True
+                   f.TxtPot.Text = "50000"
+                   f.TxtHarga.Text = "2000000"
+                   f.BtnSimpan.PerformClick()
+                   Assert.Equal(2030000L, Ui.Order("P-0002")("TOTAL"))
                End Sub)
     End Sub
 
@@ -91,6 +101,17 @@ Public Class OrderTests
                    Assert.Equal(20000L, r("PPH_PT"))
                    Assert.Equal(1030000L, r("TOTAL"))
                    Assert.Equal("2025/11", r("TGL_TERIMA"))
+
+                   ' A second click on the cleared form saves nothing.
+                   u.BtnSimpan.PerformClick()
+                   Assert.Equal("BETA", Ui.Order("P-0001")("KLIEN"))
+
+                   ' The price edited: the total keeps the tax and discount boxes.
+                   f.DGV.Rows(0).Selected = True
+                   f.BtnUpdate2.PerformClick()
+                   u.TxtHarga.Text = "2000000"
+                   u.BtnSimpan.PerformClick()
+                   Assert.Equal(2030000L, Ui.Order("P-0001")("TOTAL"))
                End Sub)
     End Sub
 

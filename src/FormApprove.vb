@@ -90,7 +90,7 @@ Public Class FormApprove
         If LblJmlTagihan.Text = "0" Then
         Else
             ' The instalment number picks one of four TAGIHAN_n/TGL_BAYAR_n column pairs. Any
-            ' other value writes nothing but still shows the Approved message and clears the form.
+            ' other value writes nothing and leaves the form as it is.
             If LblTagihan.Text = "1" Then
                 ExecSQL("update TAGIHAN set APPROVE = 'Approved' where KODE = '" & Kutip(LblKode.Text) & "' and TAGIHAN = '" & Kutip(LblTagihan.Text) & "'")
 
@@ -128,6 +128,8 @@ Public Class FormApprove
                         "AR = '" & Kutip(LblAR2.Text) & "'," & _
                         "KET = '" & Kutip(LblLunas.Text) & "'" & _
                         " where KODE = '" & Kutip(LblKode.Text) & "'")
+            Else
+                Exit Sub
             End If
 
             MsgBox("Approved", vbInformation, "APPROVED")

@@ -65,8 +65,10 @@ Public Class FormPembayaran
         ' Assigning LblSisa.Text fires LblSisa_TextChanged at once, so this test reads the text
         ' after UangText2 has formatted it.
         If LblSisa.Text = "0" Then
-            ' The mark stays set until kosong clears it, even if the amount is edited again.
+            ' The mark is cleared again when the amount is edited to leave a balance.
             LblLunas.Text = "LUNAS"
+        Else
+            LblLunas.Text = ""
         End If
     End Sub
 
@@ -95,7 +97,11 @@ Public Class FormPembayaran
 
     Private Sub BtnSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSimpan.Click
         ' The payment goes into the installment column shown in the combo box, and AR becomes the
-        ' remaining balance. Both are stored without dots.
+        ' remaining balance. Both are stored without dots. Without an amount or an installment
+        ' nothing is saved.
+        If TxtJml.Text = "" Or CmbTagihan.Text = "" Then
+            Exit Sub
+        End If
         If CmbTagihan.Text = "1" Then
             Call ExecSQL("update ORDER1 set TAGIHAN_1 = '" & Replace(Replace(TxtJml.Text, ".", ""), "'", "''") & "',  AR = '" & Replace(Replace(LblSisa.Text, ".", ""), "'", "''") & "' where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
         ElseIf CmbTagihan.Text = "2" Then

@@ -26,7 +26,7 @@ Public Class FormPembayaran2
                     dt4 = SQLTable("select sum(JUMLAH) as JUMLAH from TAGIHAN where KODE = '" & Replace(LblKode.Text, "'", "''") & "' and APPROVE = 'Approved'")
                     ' Outstanding amount is TOTAL minus the sum of all Approved payments for this
                     ' code. For example, TOTAL 10000000 with 4000000 approved leaves 6000000.
-                    LblJmlTagihan.Text = Val(dt.Rows(0).Item("TOTAL")) - Val(dt4.Rows(0).Item("JUMLAH"))
+                    LblJmlTagihan.Text = Val(dt.Rows(0).Item("TOTAL")) - Val(dt4.Rows(0).Item("JUMLAH").ToString)
                 End If
             End If
             CmbTagihan.Focus()
@@ -195,8 +195,8 @@ Public Class FormPembayaran2
     End Sub
 
     Private Sub BtnSimpan2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSimpan2.Click
-        ' An empty or "0" amount silently saves nothing.
-        If TxtJml.Text = "0" Or TxtJml.Text = "" Then
+        ' An empty or "0" amount, or no instalment chosen, silently saves nothing.
+        If TxtJml.Text = "0" Or TxtJml.Text = "" Or CmbTagihan.Text = "" Then
             Exit Sub
         End If
 

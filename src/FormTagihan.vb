@@ -20,7 +20,7 @@ Public Class FormTagihan
             CmbTagihan.Text = "1"
             CmbTagihan.Enabled = False
             ' TGL_BAYAR_INPUT holds the number of the last installment whose date was saved. If it
-            ' still points at the previous installment, this one has no stored date and DTP keeps
+            ' still points at the previous installment, or this one has no stored date, DTP keeps
             ' its current value.
             If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "" Then
 
@@ -33,7 +33,7 @@ Public Class FormTagihan
             CmbTagihan.Enabled = False
             If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "1" Then
 
-            Else
+            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_2")) Then
                 DTP.Value = Tabs.Rows(0)("TGL_BAYAR_2")
             End If
 
@@ -42,7 +42,7 @@ Public Class FormTagihan
             CmbTagihan.Enabled = False
             If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "2" Then
 
-            Else
+            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_3")) Then
                 DTP.Value = Tabs.Rows(0)("TGL_BAYAR_3")
             End If
 
@@ -51,7 +51,7 @@ Public Class FormTagihan
             CmbTagihan.Enabled = False
             If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "3" Then
 
-            Else
+            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_4")) Then
                 DTP.Value = Tabs.Rows(0)("TGL_BAYAR_4")
             End If
 
@@ -76,6 +76,8 @@ Public Class FormTagihan
             ExecSQL("update ORDER1 set TGL_BAYAR_3 = '" & Format(DTP.Value, "yyyy/MM/dd") & "', AR = '" & Replace(Replace(LblSisa.Text, ".", ""), "'", "''") & "',TGL_BAYAR_INPUT = '3' where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
         ElseIf CmbTagihan.Text = "4" Then
             ExecSQL("update ORDER1 set TGL_BAYAR_4 = '" & Format(DTP.Value, "yyyy/MM/dd") & "', AR = '" & Replace(Replace(LblSisa.Text, ".", ""), "'", "''") & "',TGL_BAYAR_INPUT = '4' where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
+        Else
+            Exit Sub
         End If
         MsgBox("Berhasil disimpan..", vbInformation, "SUKSES")
         kosong()

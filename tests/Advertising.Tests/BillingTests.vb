@@ -29,6 +29,12 @@ Public Class BillingTests
                    Assert.Equal("", r("KET"))
                    Assert.Equal("Approved", SQLTable("select APPROVE from TAGIHAN").Rows(0)(0))
 
+                   ' The reminder for an order approved before any reminder date was saved.
+                   App.FormUtama.BtnIngat2.PerformClick()
+                   App.FormTagihan.BtnCari.PerformClick()
+                   Ui.Pick("P-0001")
+                   Assert.Equal("2", App.FormTagihan.CmbTagihan.Text)
+
                    Ui.Schedule("P-0001", 2, "600000")
                    Approve("P-0001", New Date(2027, 2, 10))
                    r = Ui.Order("P-0001")
@@ -51,7 +57,7 @@ Public Class BillingTests
     End Sub
 
     <Fact>
-    Public Sub AmountAboveWhatIsOwedAndRepeatedInstalmentAreRefused()
+    Public Sub AmountAboveWhatIsOwedAndRepeatedOrMissingInstalmentAreRefused()
         Ui.Run(Sub()
                    Ui.FreshDatabase()
                    Ui.AddOrder("P-0001", 1000000)
@@ -69,6 +75,9 @@ Public Class BillingTests
                    f.TxtJml.Text = "1000001"
                    Assert.Equal("Maaf, jumlah pembayaran melebihi tagihan..", Ui.Messages.Last())
                    Assert.Equal("", f.TxtJml.Text)
+                   f.BtnSimpan2.PerformClick()
+                   f.CmbTagihan.SelectedIndex = -1
+                   f.TxtJml.Text = "500000"
                    f.BtnSimpan2.PerformClick()
                    Assert.Equal(1, SQLTable("select * from TAGIHAN").Rows.Count)
                End Sub)

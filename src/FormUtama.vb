@@ -23,6 +23,7 @@ Public Class FormUtama
                 LblServer.Text = LblServer.Text + ChrW(line)
                 line = FileRead.Read()
             End While
+            FileRead.Close()
 
 
         Catch ex As Exception

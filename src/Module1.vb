@@ -51,7 +51,7 @@ Module Module1
         Dim Cmd As New OleDbCommand
         ' The file is read outside the Try, so file errors reach the caller.
         Dim f As New FileStream(OFD.FileName, FileMode.OpenOrCreate, FileAccess.Read)
-        Dim b(f.Length) As Byte
+        Dim b(f.Length - 1) As Byte
         f.Read(b, 0, f.Length)
         f.Close()
         Try
@@ -90,7 +90,7 @@ Module Module1
             End If
             Conn.Close()
 
-            Return True
+            Return Rs
         Catch ex As Exception
             MsgBox(ex.Message)
             If Conn.State = ConnectionState.Open Then Conn.Close()

@@ -12,6 +12,16 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub CekrecordTellsWhetherTheQueryFindsARow()
+        Ui.Run(Sub()
+                   Ui.FreshDatabase()
+                   Assert.False(cekrecord("select * from ORDER1"))
+                   Ui.AddOrder("P-0001", 1000)
+                   Assert.True(cekrecord("select * from ORDER1"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MissingDatabaseFileShowsTheErrorAndFails()
         Ui.Run(Sub()
                    Dim dir As String = Ui.FreshDatabase()

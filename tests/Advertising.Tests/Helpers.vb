@@ -64,9 +64,6 @@ Friend Module Ui
             cmd.CommandText = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
             cmd.ExecuteNonQuery()
         End Using
-        ' FormUtama leaves the setting file open; the reader's finalizer lets it be written again.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
         IO.File.WriteAllText("C:\CONTOH_USAHA.TXT", dir)
         App.FormUtama.Show()
         Return dir

@@ -15,10 +15,12 @@ Public Class FormApprove
         ' Val reads "." as a decimal point, so the dots are stripped first. AR 5000000 minus
         ' "1.500.000" gives 3500000, where Val alone would read 1.5.
         LblAR2.Text = Val(LblAR.Text) - Val(Replace(LblJmlTagihan.Text, ".", ""))
-        ' Only an exact "0" marks the order paid in full; otherwise LblLunas keeps its previous
-        ' text, which kosong resets to empty.
+        ' Only an exact "0" marks the order paid in full; otherwise LblLunas is emptied, so a bill
+        ' picked before this one leaves no mark.
         If LblAR2.Text = "0" Then
             LblLunas.Text = "LUNAS"
+        Else
+            LblLunas.Text = ""
         End If
     End Sub
 

@@ -36,6 +36,13 @@ Public Class BillingTests
                    Assert.Equal("2", App.FormTagihan.CmbTagihan.Text)
 
                    Ui.Schedule("P-0001", 2, "600000")
+                   ' The bill that pays in full picked first, then another one approved.
+                   Ui.AddOrder("P-0002", 1000000)
+                   Ui.Schedule("P-0002", 1, "100000")
+                   App.FormApprove.BtnCari2.PerformClick()
+                   Ui.Pick("P-0001")
+                   Approve("P-0002", New Date(2027, 2, 1))
+                   Assert.Equal("", Ui.Order("P-0002")("KET"))
                    Approve("P-0001", New Date(2027, 2, 10))
                    r = Ui.Order("P-0001")
                    Assert.Equal(600000L, r("TAGIHAN_2"))

@@ -112,6 +112,10 @@ Public Class FormUpdate
         TxtHarga.Text = "0"
         RBPT.Checked = False
         RBCV.Checked = False
+        RBPT2.Checked = False
+        RBCV2.Checked = False
+        TxtPPN.Text = "0"
+        TxtPPH.Text = "0"
         Panel1.Visible = False
         LblPPN.Text = "0"
         LblPPH.Text = "0"

@@ -112,6 +112,14 @@ Public Class OrderTests
                    u.TxtHarga.Text = "2000000"
                    u.BtnSimpan.PerformClick()
                    Assert.Equal(2030000L, Ui.Order("P-0001")("TOTAL"))
+
+                   ' An order without tax updated next in the same window keeps no tax.
+                   AddOrder("Spanduk", "ACME", "BIRO A", "500000", False, "0", Now)
+                   f.DGV.Rows(1).Selected = True
+                   f.BtnUpdate2.PerformClick()
+                   u.BtnSimpan.PerformClick()
+                   Assert.Equal(0L, Ui.Order("P-0002")("PPN_PT"))
+                   Assert.Equal(500000L, Ui.Order("P-0002")("TOTAL"))
                End Sub)
     End Sub
 

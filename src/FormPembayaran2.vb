@@ -217,7 +217,7 @@ Public Class FormPembayaran2
     Private Sub BtnRefresh2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRefresh2.Click
         kosong()
     End Sub
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCetak2.Click
+    Private Sub BtnCetak2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCetak2.Click
         ' Printing needs both a work order code and an installment number.
         If LblKode.Text = "" Or CmbTagihan.Text = "" Then
             Exit Sub

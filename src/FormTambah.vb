@@ -55,11 +55,11 @@ Public Class FormTambah
     Public Sub Kode_Otomatis()
         ' The newest code is found by sorting the text descending, which matches numeric order
         ' only while every code keeps the four-digit zero-padded form.
-        Dim sqltable2 = SQLTable("select * from ORDER1 order by KODE desc")
-        If sqltable2.Rows.Count = 0 Then
+        Dim dt = SQLTable("select * from ORDER1 order by KODE desc")
+        If dt.Rows.Count = 0 Then
             LblKode.Text = "P-0001"
         Else
-            LblKode.Text = (sqltable2.Rows(0).Item("KODE"))
+            LblKode.Text = (dt.Rows(0).Item("KODE"))
             ' Mid from position 3 skips the "P-" prefix, so "P-0042" gives 42, which becomes 43.
             LblKode.Text = (Val(Mid(LblKode.Text, 3, 4)) + 1)
         End If

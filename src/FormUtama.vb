@@ -4,24 +4,24 @@ Public Class FormUtama
         Try
             ' Create an instance of StreamReader to read from a file.
             Dim FileRead As StreamReader
-            Dim LineFromFile As String
+            Dim FileName As String
 
-            LineFromFile = "C:\CONTOH_USAHA.TXT"
+            FileName = "C:\CONTOH_USAHA.TXT"
 
 
-            FileRead = File.OpenText(LineFromFile)
+            FileRead = File.OpenText(FileName)
 
 
             ' Cleared only after the file opened; if opening fails, the label keeps its designer
             ' text.
             LblServer.Text = ""
-            Dim line As Integer
+            Dim ch As Integer
             ' Reads one character at a time until Read returns -1, so the whole file, line breaks
             ' included, ends up in the label; an empty file leaves it blank.
-            line = FileRead.Read()
-            While line <> -1
-                LblServer.Text = LblServer.Text + ChrW(line)
-                line = FileRead.Read()
+            ch = FileRead.Read()
+            While ch <> -1
+                LblServer.Text = LblServer.Text + ChrW(ch)
+                ch = FileRead.Read()
             End While
             FileRead.Close()
 

@@ -83,11 +83,6 @@ Module Module1
             Cmd.CommandText = SQLCommand
             Dr = Cmd.ExecuteReader
             Rs = Dr.HasRows
-            If Rs Then
-                cekrecord = True
-            Else
-                cekrecord = False
-            End If
             Conn.Close()
 
             Return Rs
@@ -100,16 +95,16 @@ Module Module1
     End Function
 
 
-    Public Sub LoadGambar(ByVal xSQL As String, ByVal xSQL2 As PictureBox, ByVal xSQL3 As String)
-        ' The query must return at least one row, and column xSQL3 must hold binary data.
+    Public Sub LoadGambar(ByVal xSQL As String, ByVal xPB As PictureBox, ByVal xKolom As String)
+        ' The query must return at least one row, and column xKolom must hold binary data.
         Dim r As DataRow = Module1.SQLTable(xSQL).Rows(0)
-        Dim result() As Byte = DirectCast(r(xSQL3), Byte())
+        Dim result() As Byte = DirectCast(r(xKolom), Byte())
         Dim mStream As New System.IO.MemoryStream(result)
         mStream.Write(result, 0, result.Length)
         Dim bm As Bitmap
         ' mStream is not disposed because GDI+ needs the stream open for the Bitmap's lifetime.
         bm = New Bitmap(mStream)
-        xSQL2.Image = bm
+        xPB.Image = bm
     End Sub
     '- Eksekusi Tampil Grid
     Public Sub LoadGrid(ByVal xSQL As String, ByVal DGV As DevComponents.DotNetBar.Controls.DataGridViewX)
@@ -117,11 +112,11 @@ Module Module1
         DGV.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DGV.ReadOnly = True
     End Sub
-    Public Sub LoadCmb(ByVal xSQL As String, ByVal xCmb As ComboBox, ByVal xSQL2 As String)
+    Public Sub LoadCmb(ByVal xSQL As String, ByVal xCmb As ComboBox, ByVal xKolom As String)
         Dim r As DataRow
         ' Items are appended, so a second call lists every row again.
         For Each r In Module1.SQLTable(xSQL).Rows
-            xCmb.Items.Add(r(xSQL2))
+            xCmb.Items.Add(r(xKolom))
         Next
     End Sub
 

@@ -8,8 +8,8 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
         Friend Data As DataTable
 
-        Public Sub SetDataSource(ByVal dataSet As DataTable)
-            Data = dataSet
+        Public Sub SetDataSource(ByVal dataTable As DataTable)
+            Data = dataTable
         End Sub
     End Class
 

@@ -1,4 +1,4 @@
-' Jobs 7 to 9: billing schedule (FormPembayaran2), approval (FormApprove), reminder (FormTagihan).
+' Billing schedule (FormPembayaran2), approval (FormApprove), reminder (FormTagihan).
 Public Class BillingTests
     Private Shared Sub Approve(ByVal kode As String, ByVal paid As Date)
         Dim f = App.FormApprove

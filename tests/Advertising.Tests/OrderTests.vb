@@ -1,4 +1,4 @@
-' Jobs 2 to 6: the order list and search, add, update, delete, and emptying the database.
+' The order list and search, add, update, delete, and emptying the database.
 Public Class OrderTests
     Private Shared Sub Press(ByVal c As Control, ByVal key As Char, ByVal e As KeyPressEventArgs)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})

@@ -1,4 +1,4 @@
-' Jobs 10 and 11: the work report and the invoice, as the report viewer receives them.
+' The work report and the invoice, as the report viewer receives them.
 Public Class ReportTests
     Private Shared Function Shown(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As DataTable
         Return DirectCast(DirectCast(viewer.Controls(0), DataGridView).DataSource, DataTable)

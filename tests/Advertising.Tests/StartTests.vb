@@ -1,4 +1,4 @@
-' Job 1: the main menu reads the database folder from the setting file.
+' The main menu reads the database folder from the setting file.
 Public Class StartTests
     <Fact>
     Public Sub MainMenuReadsTheDatabaseFolderFromTheSettingFile()

@@ -177,8 +177,8 @@ Public Class FormPembayaran
     End Sub
 
     Private Sub CmbTagihan_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbTagihan.SelectedIndexChanged
-        Dim dr As DataTable
-        dr = SQLTable("select * from ORDER1 where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
+        Dim dt As DataTable
+        dt = SQLTable("select * from ORDER1 where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
 
         If CmbTagihan.Text = "1" Then
         End If

@@ -13,52 +13,52 @@ Public Class FormTagihan
     ''' name an existing ORDER1 row or this throws.
     ''' </summary>
     Sub LoadData()
-        Dim Tabs As DataTable = SQLTable("select * from ORDER1 where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
+        Dim dt As DataTable = SQLTable("select * from ORDER1 where KODE = '" & Replace(LblKode.Text, "'", "''") & "'")
         ' The first installment whose TAGIHAN_n is "0" counts as unpaid, and the combo is locked
         ' to it. If all four are non-zero, the combo and date stay as they were.
-        If Tabs.Rows(0)("TAGIHAN_1") = "0" Then
+        If dt.Rows(0)("TAGIHAN_1") = "0" Then
             CmbTagihan.Text = "1"
             CmbTagihan.Enabled = False
             ' TGL_BAYAR_INPUT holds the number of the last installment whose date was saved. If it
             ' still points at the previous installment, or this one has no stored date, DTP keeps
             ' its current value.
-            If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "" Then
+            If dt.Rows(0)("TGL_BAYAR_INPUT").ToString = "" Then
 
             Else
-                DTP.Value = Tabs.Rows(0)("TGL_BAYAR_1")
+                DTP.Value = dt.Rows(0)("TGL_BAYAR_1")
             End If
 
-        ElseIf Tabs.Rows(0)("TAGIHAN_2") = "0" Then
+        ElseIf dt.Rows(0)("TAGIHAN_2") = "0" Then
             CmbTagihan.Text = "2"
             CmbTagihan.Enabled = False
-            If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "1" Then
+            If dt.Rows(0)("TGL_BAYAR_INPUT").ToString = "1" Then
 
-            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_2")) Then
-                DTP.Value = Tabs.Rows(0)("TGL_BAYAR_2")
+            ElseIf Not IsDBNull(dt.Rows(0)("TGL_BAYAR_2")) Then
+                DTP.Value = dt.Rows(0)("TGL_BAYAR_2")
             End If
 
-        ElseIf Tabs.Rows(0)("TAGIHAN_3") = "0" Then
+        ElseIf dt.Rows(0)("TAGIHAN_3") = "0" Then
             CmbTagihan.Text = "3"
             CmbTagihan.Enabled = False
-            If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "2" Then
+            If dt.Rows(0)("TGL_BAYAR_INPUT").ToString = "2" Then
 
-            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_3")) Then
-                DTP.Value = Tabs.Rows(0)("TGL_BAYAR_3")
+            ElseIf Not IsDBNull(dt.Rows(0)("TGL_BAYAR_3")) Then
+                DTP.Value = dt.Rows(0)("TGL_BAYAR_3")
             End If
 
-        ElseIf Tabs.Rows(0)("TAGIHAN_4") = "0" Then
+        ElseIf dt.Rows(0)("TAGIHAN_4") = "0" Then
             CmbTagihan.Text = "4"
             CmbTagihan.Enabled = False
-            If Tabs.Rows(0)("TGL_BAYAR_INPUT").ToString = "3" Then
+            If dt.Rows(0)("TGL_BAYAR_INPUT").ToString = "3" Then
 
-            ElseIf Not IsDBNull(Tabs.Rows(0)("TGL_BAYAR_4")) Then
-                DTP.Value = Tabs.Rows(0)("TGL_BAYAR_4")
+            ElseIf Not IsDBNull(dt.Rows(0)("TGL_BAYAR_4")) Then
+                DTP.Value = dt.Rows(0)("TGL_BAYAR_4")
             End If
 
         End If
         ' The balance is TOTAL minus all four installments, where Val turns non-numeric text into
         ' 0. For example, 1000000 - (400000 + 0 + 0 + 0) = 600000.
-        LblSisa.Text = Tabs.Rows(0)("TOTAL") - (Val(Tabs.Rows(0)("TAGIHAN_1")) + Val(Tabs.Rows(0)("TAGIHAN_2")) + Val(Tabs.Rows(0)("TAGIHAN_3")) + Val(Tabs.Rows(0)("TAGIHAN_4")))
+        LblSisa.Text = dt.Rows(0)("TOTAL") - (Val(dt.Rows(0)("TAGIHAN_1")) + Val(dt.Rows(0)("TAGIHAN_2")) + Val(dt.Rows(0)("TAGIHAN_3")) + Val(dt.Rows(0)("TAGIHAN_4")))
     End Sub
 
     Private Sub LblSisa_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LblSisa.TextChanged
